@@ -50,10 +50,10 @@ Partial Public Class ConsolusMessageMaker
             Console.ForegroundColor = ConsoleColor.DarkBlue
             Code = Code & "Console.ForegroundColor = ConsoleColor.DarkBlue" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.DarkGray Then
-            Console.ForegroundColor = ConsoleColor.Gray
+            Console.ForegroundColor = ConsoleColor.DarkGray
             Code = Code & "Console.ForegroundColor = ConsoleColor.DarkGray" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.Gray Then
-            Console.ForegroundColor = ConsoleColor.DarkGray
+            Console.ForegroundColor = ConsoleColor.Gray
             Code = Code & "Console.ForegroundColor = ConsoleColor.Gray" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.Fuchsia Then
             Console.ForegroundColor = ConsoleColor.Magenta
@@ -107,10 +107,10 @@ Partial Public Class ConsolusMessageMaker
             Console.BackgroundColor = ConsoleColor.DarkBlue
             Code = Code & "Console.BackgroundColor = ConsoleColor.DarkBlue" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.DarkGray Then
-            Console.BackgroundColor = ConsoleColor.Gray
+            Console.BackgroundColor = ConsoleColor.DarkGray
             Code = Code & "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.Gray Then
-            Console.BackgroundColor = ConsoleColor.DarkGray
+            Console.BackgroundColor = ConsoleColor.Gray
             Code = Code & "Console.BackgroundColor = ConsoleColor.Gray" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.Fuchsia Then
             Console.BackgroundColor = ConsoleColor.Magenta
@@ -248,51 +248,50 @@ Partial Public Class ConsolusMessageMaker
             RichTextBox1.Select(A, 1)
             CaractChaine = RichTextBox1.SelectedText
 
-            ' The last character always goes to the flush branch. This keeps a trailing run from
-            ' being left unwritten when the loop ends.
-            If A < RichTextBox1.Text.Length - 1 Then
-                ' Any non-empty string compares greater than "", so this test is true exactly when
-                ' a run is already open.
-                If Chaine > "" Then
-                    ' The colors are read from the one-character selection made above. A change in
-                    ' either the text color or the back color closes the run.
-                    If RichTextBox1.SelectionColor <> CouleurCaractere Or RichTextBox1.SelectionBackColor <> CouleurFondCaractere Then
-                        CouleurCaractere = RichTextBox1.SelectionColor
-                        CouleurFondCaractere = RichTextBox1.SelectionBackColor
-
-                        ' Step back one character so CouleurTexteConsole reads the colors of the
-                        ' run being flushed, not the new character's. Chaine is non-empty here, so
-                        ' A is at least 1 and A - 1 is never negative.
-                        RichTextBox1.Select(A - 1, 1)
-                        CouleurTexteConsole()
-                        Console.Write(Chaine)
-                        ' Quotes are doubled so the run can sit inside a VB string literal. A raw
-                        ' line break cannot appear in that literal, so each LF is spliced in as
-                        ' vbLf. For He said "hi" followed by a line break, the result is
-                        ' Console.Write("He said ""hi""" & vbLf & "").
-                        Chaine = Chaine.Replace("""", """""")
-                        Chaine = Chaine.Replace(vbLf, """ & vbLf & """)
-                        Code = Code & "Console.Write(""" & Chaine & """)"
-                        Code = Code & vbCrLf & vbCrLf
-
-                        Chaine = ""
-                        Chaine = Chaine & CaractChaine
-
-                        ' Put the selection back on character A. The next loop pass and the colors
-                        ' saved above both refer to this character.
-                        RichTextBox1.Select(A, 1)
-                    Else
-                        Chaine = Chaine & CaractChaine
-                    End If
-                Else
-                    ' This is the first character of a run. Its colors become the reference the
-                    ' following characters are compared against.
+            ' Any non-empty string compares greater than "", so this test is true exactly when
+            ' a run is already open.
+            If Chaine > "" Then
+                ' The colors are read from the one-character selection made above. A change in
+                ' either the text color or the back color closes the run.
+                If RichTextBox1.SelectionColor <> CouleurCaractere Or RichTextBox1.SelectionBackColor <> CouleurFondCaractere Then
                     CouleurCaractere = RichTextBox1.SelectionColor
                     CouleurFondCaractere = RichTextBox1.SelectionBackColor
+
+                    ' Step back one character so CouleurTexteConsole reads the colors of the
+                    ' run being flushed, not the new character's. Chaine is non-empty here, so
+                    ' A is at least 1 and A - 1 is never negative.
+                    RichTextBox1.Select(A - 1, 1)
+                    CouleurTexteConsole()
+                    Console.Write(Chaine)
+                    ' Quotes are doubled so the run can sit inside a VB string literal. A raw
+                    ' line break cannot appear in that literal, so each LF is spliced in as
+                    ' vbLf. For He said "hi" followed by a line break, the result is
+                    ' Console.Write("He said ""hi""" & vbLf & "").
+                    Chaine = Chaine.Replace("""", """""")
+                    Chaine = Chaine.Replace(vbLf, """ & vbLf & """)
+                    Code = Code & "Console.Write(""" & Chaine & """)"
+                    Code = Code & vbCrLf & vbCrLf
+
+                    Chaine = ""
+                    Chaine = Chaine & CaractChaine
+
+                    ' Put the selection back on character A. The next loop pass and the colors
+                    ' saved above both refer to this character.
+                    RichTextBox1.Select(A, 1)
+                Else
                     Chaine = Chaine & CaractChaine
                 End If
             Else
+                ' This is the first character of a run. Its colors become the reference the
+                ' following characters are compared against.
+                CouleurCaractere = RichTextBox1.SelectionColor
+                CouleurFondCaractere = RichTextBox1.SelectionBackColor
                 Chaine = Chaine & CaractChaine
+            End If
+
+            ' After the last character has joined its run, the open run is flushed in its own
+            ' colors, so a trailing run is never left unwritten when the loop ends.
+            If A = RichTextBox1.Text.Length - 1 Then
                 CouleurTexteConsole()
                 Console.Write(Chaine)
                 Chaine = Chaine.Replace("""", """""")
@@ -619,7 +618,7 @@ Partial Public Class ConsolusMessageMaker
     End Sub
 
     Private Sub MenuCouleurFondTexteMagentaClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteMagentaClair.Click
-        RichTextBox1.SelectionBackColor = Color.Magenta
+        RichTextBox1.SelectionBackColor = Color.Fuchsia
     End Sub
 
     Private Sub MenuCouleurFondTexteMagentaFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteMagentaFoncé.Click
@@ -627,7 +626,7 @@ Partial Public Class ConsolusMessageMaker
     End Sub
 
     Private Sub MenuCouleurFondTexteCyanClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteCyanClair.Click
-        RichTextBox1.SelectionBackColor = Color.Cyan
+        RichTextBox1.SelectionBackColor = Color.Aqua
     End Sub
 
 #End Region
