@@ -343,7 +343,7 @@ Partial Public Class ConsolusMessageMaker
         End If
     End Sub
 
-    Private Sub BoutonQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonQuitter.Click
+    Private Sub BoutonQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonQuitter.Click, QuitterToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -378,23 +378,23 @@ Partial Public Class ConsolusMessageMaker
 
 #Region "Menu RichTextBox1"
 
-    Private Sub MenuAnnuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAnnuler.Click
+    Private Sub MenuAnnuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAnnuler.Click, AnnulerToolStripMenuItem.Click
         RichTextBox1.Undo()
     End Sub
 
-    Private Sub MenuRestaurer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuRestaurer.Click
+    Private Sub MenuRestaurer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuRestaurer.Click, RestaurerToolStripMenuItem.Click
         RichTextBox1.Redo()
     End Sub
 
-    Private Sub MenuCouper_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCouper.Click
+    Private Sub MenuCouper_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCouper.Click, CouperToolStripMenuItem.Click
         RichTextBox1.Cut()
     End Sub
 
-    Private Sub MenuCopier_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCopier.Click
+    Private Sub MenuCopier_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCopier.Click, CopierToolStripMenuItem.Click
         RichTextBox1.Copy()
     End Sub
 
-    Private Sub MenuColler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuColler.Click
+    Private Sub MenuColler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuColler.Click, CollerToolStripMenuItem.Click
         RichTextBox1.Paste()
         ' After pasting, these exact RTF sequences are removed. Each is a paragraph with nothing
         ' between \pard and \par. Any other spelling of an empty paragraph is kept.
@@ -402,12 +402,12 @@ Partial Public Class ConsolusMessageMaker
         RichTextBox1.Rtf = RichTextBox1.Rtf.Replace("\pard\f1\fs17\par", "")
     End Sub
 
-    Private Sub MenuSupprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSupprimer.Click
+    Private Sub MenuSupprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSupprimer.Click, SupprimerToolStripMenuItem.Click
         ' Deletes the selection without touching the clipboard, unlike Cut.
         RichTextBox1.SelectedText = ""
     End Sub
 
-    Private Sub MenuSélectionnerTous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSélectionnerTous.Click
+    Private Sub MenuSélectionnerTous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSélectionnerTous.Click, SélectionnerTousToolStripMenuItem.Click
         RichTextBox1.SelectAll()
     End Sub
 
@@ -627,6 +627,71 @@ Partial Public Class ConsolusMessageMaker
 
     Private Sub MenuCouleurFondTexteCyanClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteCyanClair.Click
         RichTextBox1.SelectionBackColor = Color.Aqua
+    End Sub
+
+    Private Sub MenuCouleurFondTexteCyanFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteCyanFoncé.Click
+        RichTextBox1.SelectionBackColor = Color.DarkCyan
+    End Sub
+
+#End Region
+
+#Region "Menu principale"
+
+    Private Sub NouveauToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NouveauToolStripMenuItem.Click
+        RichTextBox1.Clear()
+        FichierEnregistrement = ""
+        FichierEnregistrementExtention = ""
+    End Sub
+
+    Private Sub OuvrirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuvrirToolStripMenuItem.Click
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            FichierEnregistrement = OpenFileDialog.FileName
+            FichierEnregistrementExtention = IO.Path.GetExtension(FichierEnregistrement).ToLower()
+            If FichierEnregistrementExtention = ".rtf" Then
+                RichTextBox1.LoadFile(FichierEnregistrement, RichTextBoxStreamType.RichText)
+            Else
+                RichTextBox1.LoadFile(FichierEnregistrement, RichTextBoxStreamType.PlainText)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Saves to the file kept by Ouvrir or Enregistrer Sous, in the format of its extension.
+    ''' Without a kept file it asks for one, as Enregistrer Sous does.
+    ''' </summary>
+    Private Sub EnregistrerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerToolStripMenuItem.Click
+        If FichierEnregistrement = "" Then
+            EnregistrerSousToolStripMenuItem_Click(sender, e)
+        ElseIf FichierEnregistrementExtention = ".rtf" Then
+            RichTextBox1.SaveFile(FichierEnregistrement, RichTextBoxStreamType.RichText)
+        Else
+            RichTextBox1.SaveFile(FichierEnregistrement, RichTextBoxStreamType.PlainText)
+        End If
+    End Sub
+
+    Private Sub EnregistrerSousToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerSousToolStripMenuItem.Click
+        If SaveFileDialog.ShowDialog() = DialogResult.OK Then
+            FichierEnregistrement = SaveFileDialog.FileName
+            FichierEnregistrementExtention = IO.Path.GetExtension(FichierEnregistrement).ToLower()
+            EnregistrerToolStripMenuItem_Click(sender, e)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens the default instance, the one ChargerPageDémarrage reads, so the options chosen
+    ''' last for the session.
+    ''' </summary>
+    Private Sub PréfférencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PréfférencesToolStripMenuItem.Click
+        My.Forms.Préférences.ShowDialog()
+    End Sub
+
+    Private Sub AideToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AideToolStripMenuItem1.Click
+        MessageBox.Show("Tapez votre message dans l'éditeur, puis colorez-le avec le menu Couleurs du clic droit." & vbCrLf &
+                        "Aperçus montre le message dans la console, Valider copie son code dans le presse papier.", "Aide...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub AProposToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AProposToolStripMenuItem.Click
+        MessageBox.Show(Me.Text, "A propos...", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 #End Region
