@@ -25,16 +25,68 @@ Partial Public Class ConsolusMessageMaker
         If System.IO.File.Exists("Paramètres.Prm") Then
             ProgramStream = System.IO.File.OpenText("Paramètres.Prm")
             ParamètresString = ""
+            With My.Forms.Préférences
+                .ChargerPageDémarrage.Checked = ProgramStream.ReadLine()
+                .MémoriserPositionFenêtre.Checked = ProgramStream.ReadLine()
+                .MémoriserTailleFenêtre.Checked = ProgramStream.ReadLine()
+                .CouleurFondEditeur.Text = ProgramStream.ReadLine()
+                .CouleurTexteEditeur.Text = ProgramStream.ReadLine()
+                .CouleurFondTexteEditeur.Text = ProgramStream.ReadLine()
+                Dim Position As New Point(ProgramStream.ReadLine(), ProgramStream.ReadLine())
+                Dim Taille As New Size(ProgramStream.ReadLine(), ProgramStream.ReadLine())
+                If .MémoriserPositionFenêtre.Checked = True Then
+                    Me.StartPosition = FormStartPosition.Manual
+                    Me.Location = Position
+                End If
+                If .MémoriserTailleFenêtre.Checked = True Then
+                    Me.Size = Taille
+                End If
+                AppliquerCouleur(CouleurDeFondToolStripMenuItem, .CouleurFondEditeur.Text)
+                AppliquerCouleur(CouleurDuTexteToolStripMenuItem, .CouleurTexteEditeur.Text)
+                AppliquerCouleur(CouleurDuFondDuTexteToolStripMenuItem, .CouleurFondTexteEditeur.Text)
+            End With
             ProgramStream.Close()
 
         End If
     End Sub
 
-    Public Sub SauverParamètres()
+    ''' <summary>
+    ''' Gives the editor a colour named as in the Préférences lists, by clicking the item of the
+    ''' same name in the given Couleurs menu, so the colour is the one that menu gives.
+    ''' </summary>
+    Private Sub AppliquerCouleur(ByVal Menu As ToolStripMenuItem, ByVal Nom As String)
+        For Each Couleur As ToolStripMenuItem In Menu.DropDownItems.OfType(Of ToolStripMenuItem)()
+            If Couleur.HasDropDownItems Then
+                AppliquerCouleur(Couleur, Nom)
+            ElseIf String.Compare(Couleur.Text, Nom, True) = 0 Then
+                Couleur.PerformClick()
+            End If
+        Next
+    End Sub
 
+    ''' <summary>
+    ''' Writes the options of the Préférences dialog and the window's place and size, one value a
+    ''' line, in the order ChargerParamètres reads them.
+    ''' </summary>
+    Public Sub SauverParamètres()
+        Dim ProgramStream As StreamWriter = File.CreateText("Paramètres.Prm")
+        With My.Forms.Préférences
+            ProgramStream.WriteLine(.ChargerPageDémarrage.Checked)
+            ProgramStream.WriteLine(.MémoriserPositionFenêtre.Checked)
+            ProgramStream.WriteLine(.MémoriserTailleFenêtre.Checked)
+            ProgramStream.WriteLine(.CouleurFondEditeur.Text)
+            ProgramStream.WriteLine(.CouleurTexteEditeur.Text)
+            ProgramStream.WriteLine(.CouleurFondTexteEditeur.Text)
+        End With
+        ProgramStream.WriteLine(Me.Left)
+        ProgramStream.WriteLine(Me.Top)
+        ProgramStream.WriteLine(Me.Width)
+        ProgramStream.WriteLine(Me.Height)
+        ProgramStream.Close()
     End Sub
 
     Private Sub ConsolusMessageMaker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Call ChargerParamètres()
         ' The startup page is loaded before the form is shown, so the checkbox state at that
         ' moment decides whether it appears.
         Call ChargerPageDémarrage()
@@ -75,6 +127,7 @@ Partial Public Class ConsolusMessageMaker
         Answer = MessageBox.Show("      Vous êtes sur de vouloir quitter le programme ?", "Avertissement", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         ' The Value Answer returns the value with regards to the Yes Or No from the MessageBox
         If Answer = DialogResult.Yes Then
+            Call SauverParamètres()
             End
         Else
             ' Cancelling the close keeps the form and the application running after a No

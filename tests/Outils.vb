@@ -9,11 +9,14 @@ Public Module Outils
     Public ReadOnly DossierProgramme As String = AppDomain.CurrentDomain.BaseDirectory
     Public DernierMessage As String = ""
 
-    Public Function NouvelleFenetre() As ConsolusMessageMaker
+    ''' <summary>Sans MemeDossier, la fenêtre démarre dans un dossier de travail neuf.</summary>
+    Public Function NouvelleFenetre(Optional ByVal MemeDossier As Boolean = False) As ConsolusMessageMaker
         Global.MessageConsolusMaker.My.MyProject.Forms.Préférences = Nothing
-        Dim Dossier As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(Dossier)
-        Directory.SetCurrentDirectory(Dossier)
+        If Not MemeDossier Then
+            Dim Dossier As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+            Directory.CreateDirectory(Dossier)
+            Directory.SetCurrentDirectory(Dossier)
+        End If
         Dim Fenetre As New ConsolusMessageMaker()
         Fenetre.Show()
         Return Fenetre
