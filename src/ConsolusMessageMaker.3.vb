@@ -647,11 +647,7 @@ Partial Public Class ConsolusMessageMaker
         If OpenFileDialog.ShowDialog() = DialogResult.OK Then
             FichierEnregistrement = OpenFileDialog.FileName
             FichierEnregistrementExtention = IO.Path.GetExtension(FichierEnregistrement).ToLower()
-            If FichierEnregistrementExtention = ".rtf" Then
-                RichTextBox1.LoadFile(FichierEnregistrement, RichTextBoxStreamType.RichText)
-            Else
-                RichTextBox1.LoadFile(FichierEnregistrement, RichTextBoxStreamType.PlainText)
-            End If
+            RichTextBox1.LoadFile(FichierEnregistrement, If(FichierEnregistrementExtention = ".rtf", RichTextBoxStreamType.RichText, RichTextBoxStreamType.PlainText))
         End If
     End Sub
 
@@ -662,10 +658,8 @@ Partial Public Class ConsolusMessageMaker
     Private Sub EnregistrerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerToolStripMenuItem.Click
         If FichierEnregistrement = "" Then
             EnregistrerSousToolStripMenuItem_Click(sender, e)
-        ElseIf FichierEnregistrementExtention = ".rtf" Then
-            RichTextBox1.SaveFile(FichierEnregistrement, RichTextBoxStreamType.RichText)
         Else
-            RichTextBox1.SaveFile(FichierEnregistrement, RichTextBoxStreamType.PlainText)
+            RichTextBox1.SaveFile(FichierEnregistrement, If(FichierEnregistrementExtention = ".rtf", RichTextBoxStreamType.RichText, RichTextBoxStreamType.PlainText))
         End If
     End Sub
 
