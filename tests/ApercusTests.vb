@@ -1,7 +1,7 @@
 Public Class ApercusTests
 
     ''' <summary>Clique le bouton ou le menu donné et rend ce qu'il a écrit dans la console.</summary>
-    Private Function Console_(ByVal Clic As Action) As String
+    Private Function SortieConsole(ByVal Clic As Action) As String
         Dim Avant As TextWriter = Console.Out
         Dim Sortie As New StringWriter()
         Console.SetOut(Sortie)
@@ -20,11 +20,11 @@ Public Class ApercusTests
             Colorier(Fenetre, 0, 6, Fenetre.MenuCouleurTexteRougeClair)
             Colorier(Fenetre, 6, 5, Fenetre.MenuCouleurTexteBleuClair)
 
-            Assert.Equal("Rouge Bleu" & vbLf, Console_(AddressOf Fenetre.BoutonAperçus.PerformClick))
+            Assert.Equal("Rouge Bleu" & vbLf, SortieConsole(AddressOf Fenetre.BoutonAperçus.PerformClick))
             Assert.Contains("Console.ForegroundColor = ConsoleColor.Red" & vbCrLf & "Console.BackgroundColor = ConsoleColor.Black" & vbCrLf & "Console.Write(""Rouge "")", Fenetre.Code)
             Assert.Contains("Console.ForegroundColor = ConsoleColor.Blue" & vbCrLf & "Console.BackgroundColor = ConsoleColor.Black" & vbCrLf & "Console.Write(""Bleu"" & vbLf & """")", Fenetre.Code)
 
-            Assert.Equal("Rouge Bleu" & vbLf, Console_(AddressOf Fenetre.MenuActualiserAperçus.PerformClick))
+            Assert.Equal("Rouge Bleu" & vbLf, SortieConsole(AddressOf Fenetre.MenuActualiserAperçus.PerformClick))
             Fenetre.MenuFermerAperçus.PerformClick()
             Assert.False(Fenetre.EtasConsole)
         End Using
@@ -38,7 +38,7 @@ Public Class ApercusTests
             Colorier(Fenetre, 13, 4, Fenetre.MenuCouleurTexteJaune)
             RepondreAuMessage("OK")
 
-            Console_(AddressOf Fenetre.BoutonValider.PerformClick)
+            SortieConsole(AddressOf Fenetre.BoutonValider.PerformClick)
 
             Assert.Equal("Information..." & vbLf & "Le code à été copier dans le presse papier.", DernierMessage)
             Assert.Equal("Console.BackgroundColor = ConsoleColor.White" & vbCrLf & "Console.Clear()" & vbCrLf & vbCrLf &
@@ -56,7 +56,7 @@ Public Class ApercusTests
             Colorier(Fenetre, 0, 2, Fenetre.MenuCouleurTexteRougeClair)
             Colorier(Fenetre, 2, 1, Fenetre.MenuCouleurTexteBleuClair)
 
-            Console_(AddressOf Fenetre.BoutonAperçus.PerformClick)
+            SortieConsole(AddressOf Fenetre.BoutonAperçus.PerformClick)
 
             Assert.Contains("ConsoleColor.Red" & vbCrLf & "Console.BackgroundColor = ConsoleColor.Black" & vbCrLf & "Console.Write(""ab"")", Fenetre.Code)
             Assert.Contains("ConsoleColor.Blue" & vbCrLf & "Console.BackgroundColor = ConsoleColor.Black" & vbCrLf & "Console.Write(""c"")", Fenetre.Code)
@@ -68,7 +68,7 @@ Public Class ApercusTests
         Using Fenetre As ConsolusMessageMaker = NouvelleFenetre()
             Fenetre.MenuCouleurFondBleuFoncé.PerformClick()
 
-            Console_(AddressOf Fenetre.BoutonAperçus.PerformClick)
+            SortieConsole(AddressOf Fenetre.BoutonAperçus.PerformClick)
 
             Assert.StartsWith("Console.BackgroundColor = ConsoleColor.DarkBlue" & vbCrLf & "Console.Clear()", Fenetre.Code)
         End Using
@@ -79,11 +79,11 @@ Public Class ApercusTests
         Using Fenetre As ConsolusMessageMaker = NouvelleFenetre()
             Fenetre.RichTextBox1.Text = "ab" & vbLf
             Colorier(Fenetre, 0, 2, Fenetre.MenuCouleurFondTexteMagentaClair)
-            Console_(AddressOf Fenetre.BoutonAperçus.PerformClick)
+            SortieConsole(AddressOf Fenetre.BoutonAperçus.PerformClick)
             Assert.Contains("Console.BackgroundColor = ConsoleColor.Magenta" & vbCrLf & "Console.Write(""ab", Fenetre.Code)
 
             Colorier(Fenetre, 0, 2, Fenetre.MenuCouleurFondTexteCyanClair)
-            Console_(AddressOf Fenetre.MenuActualiserAperçus.PerformClick)
+            SortieConsole(AddressOf Fenetre.MenuActualiserAperçus.PerformClick)
             Assert.Contains("Console.BackgroundColor = ConsoleColor.Cyan" & vbCrLf & "Console.Write(""ab", Fenetre.Code)
         End Using
     End Sub
@@ -94,7 +94,7 @@ Public Class ApercusTests
             Fenetre.RichTextBox1.Text = "Message"
             Fenetre.BeginInvoke(New Action(AddressOf Fenetre.MenuFermerAperçus.PerformClick))
 
-            Assert.Equal("", Console_(AddressOf Fenetre.BoutonAperçus.PerformClick))
+            Assert.Equal("", SortieConsole(AddressOf Fenetre.BoutonAperçus.PerformClick))
             Assert.DoesNotContain("Console.Write(", Fenetre.Code)
         End Using
     End Sub
