@@ -218,14 +218,13 @@ Partial Public Class ConsolusMessageMaker
         Dim CouleurFondCaractere As Color = New Color()
 
         OuvrirConsole()
+        Code = "" ' Each pass starts from an empty Code, so it holds the code of the current text only.
 
         ' The background is set before Console.Clear because Clear fills the window with the
         ' current BackgroundColor.
         CouleurFondConsole()
         Console.Clear()
 
-        ' Code is only ever appended to in this class. Each pass adds to whatever earlier passes
-        ' left in it.
         Code = Code & "Console.Clear()" & vbCrLf & vbCrLf
 
         ' Consecutive characters with the same text and back color are gathered into Chaine, and

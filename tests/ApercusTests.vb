@@ -50,6 +50,22 @@ Public Class ApercusTests
     End Sub
 
     <Fact>
+    Public Sub ValiderApresAperçusNeCopieQueLeCodeDuTexteActuel()
+        Using Fenetre As ConsolusMessageMaker = NouvelleFenetre()
+            Fenetre.RichTextBox1.Text = "Ancien"
+            SortieConsole(AddressOf Fenetre.BoutonAperçus.PerformClick)
+            Fenetre.RichTextBox1.Text = "Nouveau"
+            RepondreAuMessage("OK")
+
+            SortieConsole(AddressOf Fenetre.BoutonValider.PerformClick)
+
+            Assert.Equal("Console.BackgroundColor = ConsoleColor.White" & vbCrLf & "Console.Clear()" & vbCrLf & vbCrLf &
+                         "Console.ForegroundColor = ConsoleColor.Black" & vbCrLf & "Console.BackgroundColor = ConsoleColor.Black" & vbCrLf &
+                         "Console.Write(""Nouveau"")" & vbCrLf & vbCrLf & vbCrLf, Clipboard.GetText())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnChangementDeCouleurAuDernierCaractereOuvreUnNouveauSegment()
         Using Fenetre As ConsolusMessageMaker = NouvelleFenetre()
             Fenetre.RichTextBox1.Text = "abc" & vbLf
