@@ -50,11 +50,11 @@ Partial Public Class ConsolusMessageMaker
             Console.ForegroundColor = ConsoleColor.DarkBlue
             Code = Code & "Console.ForegroundColor = ConsoleColor.DarkBlue" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.DarkGray Then
-            Console.ForegroundColor = ConsoleColor.DarkGray
-            Code = Code & "Console.ForegroundColor = ConsoleColor.DarkGray" & vbCrLf
-        ElseIf RichTextBox1.SelectionColor = Color.Gray Then
             Console.ForegroundColor = ConsoleColor.Gray
             Code = Code & "Console.ForegroundColor = ConsoleColor.Gray" & vbCrLf
+        ElseIf RichTextBox1.SelectionColor = Color.Gray Then
+            Console.ForegroundColor = ConsoleColor.DarkGray
+            Code = Code & "Console.ForegroundColor = ConsoleColor.DarkGray" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.Fuchsia Then
             Console.ForegroundColor = ConsoleColor.Magenta
             Code = Code & "Console.ForegroundColor = ConsoleColor.Magenta" & vbCrLf
@@ -107,11 +107,11 @@ Partial Public Class ConsolusMessageMaker
             Console.BackgroundColor = ConsoleColor.DarkBlue
             Code = Code & "Console.BackgroundColor = ConsoleColor.DarkBlue" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.DarkGray Then
-            Console.BackgroundColor = ConsoleColor.DarkGray
-            Code = Code & "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
-        ElseIf RichTextBox1.SelectionBackColor = Color.Gray Then
             Console.BackgroundColor = ConsoleColor.Gray
             Code = Code & "Console.BackgroundColor = ConsoleColor.Gray" & vbCrLf
+        ElseIf RichTextBox1.SelectionBackColor = Color.Gray Then
+            Console.BackgroundColor = ConsoleColor.DarkGray
+            Code = Code & "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.Fuchsia Then
             Console.BackgroundColor = ConsoleColor.Magenta
             Code = Code & "Console.BackgroundColor = ConsoleColor.Magenta" & vbCrLf
@@ -173,11 +173,11 @@ Partial Public Class ConsolusMessageMaker
             Console.BackgroundColor = ConsoleColor.DarkBlue
             Code = Code & "Console.BackgroundColor = ConsoleColor.DarkBlue" & vbCrLf
         ElseIf RichTextBox1.BackColor = Color.DarkGray Then
-            Console.BackgroundColor = ConsoleColor.DarkGray
-            Code = Code & "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
-        ElseIf RichTextBox1.BackColor = Color.Gray Then
             Console.BackgroundColor = ConsoleColor.Gray
             Code = Code & "Console.BackgroundColor = ConsoleColor.Gray" & vbCrLf
+        ElseIf RichTextBox1.BackColor = Color.Gray Then
+            Console.BackgroundColor = ConsoleColor.DarkGray
+            Code = Code & "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
         ElseIf RichTextBox1.BackColor = Color.Fuchsia Then
             Console.BackgroundColor = ConsoleColor.Magenta
             Code = Code & "Console.BackgroundColor = ConsoleColor.Magenta" & vbCrLf

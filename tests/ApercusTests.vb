@@ -91,16 +91,23 @@ Public Class ApercusTests
     End Sub
 
     <Fact>
-    Public Sub LesFondsDuTexteMagentaEtCyanClairSontReconnus()
+    Public Sub LesNuancesClairesEtFonceesDonnentLeurConsoleColor()
         Using Fenetre As ConsolusMessageMaker = NouvelleFenetre()
             Fenetre.RichTextBox1.Text = "ab" & vbLf
+            Colorier(Fenetre, 0, 1, Fenetre.MenuCouleurTexteGrisClair)
+            Colorier(Fenetre, 1, 1, Fenetre.MenuCouleurTexteGrisFoncé)
             Colorier(Fenetre, 0, 2, Fenetre.MenuCouleurFondTexteMagentaClair)
             SortieConsole(AddressOf Fenetre.BoutonAperçus.PerformClick)
-            Assert.Contains("Console.BackgroundColor = ConsoleColor.Magenta" & vbCrLf & "Console.Write(""ab", Fenetre.Code)
+            Assert.Contains("Console.ForegroundColor = ConsoleColor.Gray" & vbCrLf & "Console.BackgroundColor = ConsoleColor.Magenta" & vbCrLf & "Console.Write(""a"")", Fenetre.Code)
+            Assert.Contains("Console.ForegroundColor = ConsoleColor.DarkGray" & vbCrLf & "Console.BackgroundColor = ConsoleColor.Magenta" & vbCrLf & "Console.Write(""b"")", Fenetre.Code)
 
             Colorier(Fenetre, 0, 2, Fenetre.MenuCouleurFondTexteCyanClair)
             SortieConsole(AddressOf Fenetre.MenuActualiserAperçus.PerformClick)
-            Assert.Contains("Console.BackgroundColor = ConsoleColor.Cyan" & vbCrLf & "Console.Write(""ab", Fenetre.Code)
+            Assert.Contains("Console.BackgroundColor = ConsoleColor.Cyan" & vbCrLf & "Console.Write(""a", Fenetre.Code)
+
+            Colorier(Fenetre, 0, 2, Fenetre.MenuCouleurFondTexteGrisClair)
+            SortieConsole(AddressOf Fenetre.MenuActualiserAperçus.PerformClick)
+            Assert.Contains("Console.BackgroundColor = ConsoleColor.Gray" & vbCrLf & "Console.Write(""a", Fenetre.Code)
         End Using
     End Sub
 
