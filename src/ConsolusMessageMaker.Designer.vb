@@ -35,7 +35,7 @@ Partial Class ConsolusMessageMaker
         Me.MenuCouleurFondRougeFoncé = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem18 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuCouleurFondVertClair = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuCouleurFondVersFoncé = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuCouleurFondVertFoncé = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem19 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuCouleurFondBleuClair = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuCouleurFondBleuFoncé = New System.Windows.Forms.ToolStripMenuItem()
@@ -93,7 +93,7 @@ Partial Class ConsolusMessageMaker
         Me.MenuCouleurFondTexteRougeFoncé = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuCouleurFondTexteVertClair = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuCouleurFondTexteVersFoncé = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuCouleurFondTexteVertFoncé = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem14 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuCouleurFondTexteBleuClair = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuCouleurFondTexteBleuFoncé = New System.Windows.Forms.ToolStripMenuItem()
@@ -128,7 +128,7 @@ Partial Class ConsolusMessageMaker
         Me.ToolStripSeparator16 = New System.Windows.Forms.ToolStripSeparator()
         Me.SélectionnerTousToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PréfférencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PréférencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AideToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator17 = New System.Windows.Forms.ToolStripSeparator()
@@ -334,7 +334,7 @@ Partial Class ConsolusMessageMaker
         '
         'ToolStripMenuItem18
         '
-        Me.ToolStripMenuItem18.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCouleurFondVertClair, Me.MenuCouleurFondVersFoncé})
+        Me.ToolStripMenuItem18.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCouleurFondVertClair, Me.MenuCouleurFondVertFoncé})
         Me.ToolStripMenuItem18.Name = "ToolStripMenuItem18"
         Me.ToolStripMenuItem18.Size = New System.Drawing.Size(121, 22)
         Me.ToolStripMenuItem18.Text = "Vert"
@@ -346,12 +346,12 @@ Partial Class ConsolusMessageMaker
         Me.MenuCouleurFondVertClair.Size = New System.Drawing.Size(128, 22)
         Me.MenuCouleurFondVertClair.Text = "Vert clair"
         '
-        'MenuCouleurFondVersFoncé
+        'MenuCouleurFondVertFoncé
         '
-        Me.MenuCouleurFondVersFoncé.Image = CType(resources.GetObject("MenuCouleurFondVersFoncé.Image"), System.Drawing.Image)
-        Me.MenuCouleurFondVersFoncé.Name = "MenuCouleurFondVersFoncé"
-        Me.MenuCouleurFondVersFoncé.Size = New System.Drawing.Size(128, 22)
-        Me.MenuCouleurFondVersFoncé.Text = "Vert foncé"
+        Me.MenuCouleurFondVertFoncé.Image = CType(resources.GetObject("MenuCouleurFondVertFoncé.Image"), System.Drawing.Image)
+        Me.MenuCouleurFondVertFoncé.Name = "MenuCouleurFondVertFoncé"
+        Me.MenuCouleurFondVertFoncé.Size = New System.Drawing.Size(128, 22)
+        Me.MenuCouleurFondVertFoncé.Text = "Vert foncé"
         '
         'ToolStripMenuItem19
         '
@@ -728,7 +728,7 @@ Partial Class ConsolusMessageMaker
         '
         'ToolStripMenuItem11
         '
-        Me.ToolStripMenuItem11.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCouleurFondTexteVertClair, Me.MenuCouleurFondTexteVersFoncé})
+        Me.ToolStripMenuItem11.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuCouleurFondTexteVertClair, Me.MenuCouleurFondTexteVertFoncé})
         Me.ToolStripMenuItem11.Name = "ToolStripMenuItem11"
         Me.ToolStripMenuItem11.Size = New System.Drawing.Size(121, 22)
         Me.ToolStripMenuItem11.Text = "Vert"
@@ -740,12 +740,12 @@ Partial Class ConsolusMessageMaker
         Me.MenuCouleurFondTexteVertClair.Size = New System.Drawing.Size(128, 22)
         Me.MenuCouleurFondTexteVertClair.Text = "Vert clair"
         '
-        'MenuCouleurFondTexteVersFoncé
+        'MenuCouleurFondTexteVertFoncé
         '
-        Me.MenuCouleurFondTexteVersFoncé.Image = CType(resources.GetObject("MenuCouleurFondTexteVersFoncé.Image"), System.Drawing.Image)
-        Me.MenuCouleurFondTexteVersFoncé.Name = "MenuCouleurFondTexteVersFoncé"
-        Me.MenuCouleurFondTexteVersFoncé.Size = New System.Drawing.Size(128, 22)
-        Me.MenuCouleurFondTexteVersFoncé.Text = "Vert foncé"
+        Me.MenuCouleurFondTexteVertFoncé.Image = CType(resources.GetObject("MenuCouleurFondTexteVertFoncé.Image"), System.Drawing.Image)
+        Me.MenuCouleurFondTexteVertFoncé.Name = "MenuCouleurFondTexteVertFoncé"
+        Me.MenuCouleurFondTexteVertFoncé.Size = New System.Drawing.Size(128, 22)
+        Me.MenuCouleurFondTexteVertFoncé.Text = "Vert foncé"
         '
         'ToolStripMenuItem14
         '
@@ -978,18 +978,18 @@ Partial Class ConsolusMessageMaker
         '
         'OptionsToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PréfférencesToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PréférencesToolStripMenuItem})
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
         Me.OptionsToolStripMenuItem.Text = "Options"
         '
-        'PréfférencesToolStripMenuItem
+        'PréférencesToolStripMenuItem
         '
-        Me.PréfférencesToolStripMenuItem.Image = CType(resources.GetObject("PréfférencesToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.PréfférencesToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.PréfférencesToolStripMenuItem.Name = "PréfférencesToolStripMenuItem"
-        Me.PréfférencesToolStripMenuItem.Size = New System.Drawing.Size(164, 38)
-        Me.PréfférencesToolStripMenuItem.Text = "Préfférences..."
+        Me.PréférencesToolStripMenuItem.Image = CType(resources.GetObject("PréférencesToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.PréférencesToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.PréférencesToolStripMenuItem.Name = "PréférencesToolStripMenuItem"
+        Me.PréférencesToolStripMenuItem.Size = New System.Drawing.Size(164, 38)
+        Me.PréférencesToolStripMenuItem.Text = "Préfférences..."
         '
         'AideToolStripMenuItem
         '

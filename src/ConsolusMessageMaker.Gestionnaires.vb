@@ -447,7 +447,7 @@ Partial Public Class ConsolusMessageMaker
         KryptonGroup1.StateNormal.Back.Color1 = Color.Lime
     End Sub
 
-    Private Sub MenuCouleurFondVersFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondVersFoncé.Click
+    Private Sub MenuCouleurFondVertFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondVertFoncé.Click
         RichTextBox1.BackColor = Color.Green
         KryptonGroup1.StateNormal.Back.Color1 = Color.Green
     End Sub
@@ -596,7 +596,7 @@ Partial Public Class ConsolusMessageMaker
         RichTextBox1.SelectionBackColor = Color.Lime
     End Sub
 
-    Private Sub MenuCouleurFondTexteVersFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteVersFoncé.Click
+    Private Sub MenuCouleurFondTexteVertFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteVertFoncé.Click
         RichTextBox1.SelectionBackColor = Color.Green
     End Sub
 
@@ -674,7 +674,7 @@ Partial Public Class ConsolusMessageMaker
     ''' Opens the default instance, the one ChargerPageDémarrage reads, so the options chosen
     ''' last for the session.
     ''' </summary>
-    Private Sub PréfférencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PréfférencesToolStripMenuItem.Click
+    Private Sub PréférencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PréférencesToolStripMenuItem.Click
         My.Forms.Préférences.ShowDialog()
     End Sub
 

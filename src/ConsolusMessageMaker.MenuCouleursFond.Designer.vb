@@ -7,7 +7,7 @@ Partial Class ConsolusMessageMaker
     Friend WithEvents MenuCouleurFondTexteRougeFoncé As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCouleurFondTexteVertClair As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuCouleurFondTexteVersFoncé As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuCouleurFondTexteVertFoncé As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCouleurFondTexteBleuClair As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCouleurFondTexteBleuFoncé As System.Windows.Forms.ToolStripMenuItem
@@ -35,7 +35,7 @@ Partial Class ConsolusMessageMaker
     Friend WithEvents MenuCouleurFondRougeFoncé As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCouleurFondVertClair As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuCouleurFondVersFoncé As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuCouleurFondVertFoncé As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCouleurFondBleuClair As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCouleurFondBleuFoncé As System.Windows.Forms.ToolStripMenuItem

@@ -21,10 +21,8 @@ Partial Public Class ConsolusMessageMaker
 
     Public Sub ChargerParamètres()
         Dim ProgramStream As StreamReader
-        Dim ParamètresString As String
         If System.IO.File.Exists("Paramètres.Prm") Then
             ProgramStream = System.IO.File.OpenText("Paramètres.Prm")
-            ParamètresString = ""
             With My.Forms.Préférences
                 .ChargerPageDémarrage.Checked = ProgramStream.ReadLine()
                 .MémoriserPositionFenêtre.Checked = ProgramStream.ReadLine()
@@ -119,7 +117,7 @@ Partial Public Class ConsolusMessageMaker
         End If
     End Sub
 
-    Private Sub ConsoleGraphique_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub ConsolusMessageMaker_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Dim Answer As Integer
         ' No is the default button, so pressing Enter does not quit. Answering Yes runs End,

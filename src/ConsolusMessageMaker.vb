@@ -29,7 +29,7 @@ Partial Public Class ConsolusMessageMaker
     Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SélectionnerTousToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PréfférencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PréférencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AideToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator

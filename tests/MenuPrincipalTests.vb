@@ -49,7 +49,7 @@ Public Class MenuPrincipalTests
     Public Sub PreferencesOuvreLeDialogueQueLeDemarrageLit()
         Using Fenetre As ConsolusMessageMaker = NouvelleFenetre()
             RepondreAuMessage("Valider", Sub(Dialogue) CType(Dialogue, Préférences).ChargerPageDémarrage.Checked = False)
-            Fenetre.PréfférencesToolStripMenuItem.PerformClick()
+            Fenetre.PréférencesToolStripMenuItem.PerformClick()
             Assert.StartsWith("Préférences", DernierMessage)
             Assert.False(Global.MessageConsolusMaker.My.MyProject.Forms.Préférences.ChargerPageDémarrage.Checked)
         End Using
